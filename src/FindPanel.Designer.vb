@@ -42,7 +42,7 @@ Partial Class FindPanel
       '
       Me.ctl_Sep_Top_Top.Location = New System.Drawing.Point(6, 20)
       Me.ctl_Sep_Top_Top.Name = "ctl_Sep_Top_Top"
-      Me.ctl_Sep_Top_Top.SetOrientation(Separator.Orientations.Horizontal)
+      Me.ctl_Sep_Top_Top.Style = Separator.SepStyle.Horizontal
       Me.ctl_Sep_Top_Top.Size = New System.Drawing.Size(275, 2)
       Me.ctl_Sep_Top_Top.TabIndex = 114
       '
