@@ -29,6 +29,23 @@ Partial Friend Class FindPanel
       Me.m_frmMain = frmMain
    End Sub
 
+   ''' <summary>
+   ''' Finds txt_Find's text in the main form's page from the end of its selection on, wrapping
+   ''' to the start once, and selects it; shows lbl_NoMatches when there is none.
+   ''' </summary>
+   Friend Sub FindIt()
+      Dim page As TextBox = m_frmMain.txtPage
+      m_frmMain.picCancel.Visible = True
+      m_frmMain.picCancel.Enabled = True
+      Dim at As Integer = page.Text.IndexOf(txt_Find.Text, page.SelectionStart + page.SelectionLength, StringComparison.Ordinal)
+      If at < 0 Then at = page.Text.IndexOf(txt_Find.Text, StringComparison.Ordinal)
+      lbl_NoMatches.Visible = at < 0
+      If at >= 0 Then
+         page.Select(at, txt_Find.Text.Length)
+         page.ScrollToCaret()
+      End If
+   End Sub
+
    Friend Sub CloseSearchPanel(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_Dir_Cancel.Click
       Try
          m_frmMain.txtAddress.Focus()
