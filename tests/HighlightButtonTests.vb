@@ -1,0 +1,31 @@
+Imports System.ComponentModel.Design
+
+Public Class HighlightButtonTests
+
+   <Fact>
+   Public Sub HoverBrightensTheImageAndLeavingDarkensItAgain()
+      Using b As New HighlightButton()
+         Dim before As Color = b.GetImage().GetPixel(4, 4)
+         Raise(b.cmd_UserControl, "OnMouseEnter", EventArgs.Empty)
+         Dim lit As Color = b.GetImage().GetPixel(4, 4)
+         Assert.InRange(CInt(lit.R) - before.R, 20, 30)
+         Raise(b.cmd_UserControl, "OnMouseLeave", EventArgs.Empty)
+         Assert.InRange(CInt(b.GetImage().GetPixel(4, 4).R) - before.R, -2, 2)
+      End Using
+   End Sub
+
+   <Fact>
+   Public Sub SmartTagHoldsOneCachedPanelWithAHeaderAndItsProperty()
+      Using surface As New DesignSurface(GetType(UserControl))
+         Dim host As IDesignerHost = CType(surface.GetService(GetType(IDesignerHost)), IDesignerHost)
+         Dim designer As ControlActionDesigner = Assert.IsType(Of ControlActionDesigner)(host.GetDesigner(host.CreateComponent(GetType(HighlightButton))))
+         Assert.Same(designer.ActionLists, designer.ActionLists)
+         Dim panel As DesignerActionListPanel = Assert.IsType(Of DesignerActionListPanel)(Assert.Single(designer.ActionLists))
+         Dim items As DesignerActionItemCollection = panel.GetSortedActionItems()
+         Assert.Equal(2, items.Count)
+         Dim header As DesignerActionHeaderItem = Assert.IsType(Of DesignerActionHeaderItem)(items(0))
+         Assert.Equal(header.DisplayName, Assert.IsType(Of DesignerActionPropertyItem)(items(1)).Category)
+      End Using
+   End Sub
+
+End Class
