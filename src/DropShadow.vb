@@ -8,7 +8,7 @@ Friend Class DropShadow
    Private Const ShadowWidth As Integer = 4
 
    Public Sub New()
-      SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.UserPaint Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.OptimizedDoubleBuffer Or ControlStyles.ResizeRedraw, True)
+      SetStyle(ControlStyles.SupportsTransparentBackColor Or ControlStyles.ResizeRedraw, True)
    End Sub
 
    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)

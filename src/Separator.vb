@@ -8,17 +8,7 @@ Friend Class Separator
       Horizontal
    End Enum
 
-   Private m_Style As SepStyle = SepStyle.Horizontal
-
-   Public Property Style() As SepStyle
-      Get
-         Return m_Style
-      End Get
-      Set(ByVal value As SepStyle)
-         m_Style = value
-         Invalidate()
-      End Set
-   End Property
+   Public Property Style As SepStyle = SepStyle.Horizontal
 
    Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
       e.Graphics.DrawLine(SystemPens.ControlDark, 0, 0, Width, 0)
