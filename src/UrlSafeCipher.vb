@@ -15,6 +15,7 @@ Public NotInheritable Class UrlSafeCipher
             e = e.Replace("/"c, "_"c)
 
         Catch ex As Exception
+            Throw
         Finally
             algorithm = Nothing
             by = Nothing
@@ -38,6 +39,7 @@ Public NotInheritable Class UrlSafeCipher
             m = by.Decrypt(t, u)
 
         Catch ex As Exception
+            Throw
         Finally
             u = Nothing
             by = Nothing

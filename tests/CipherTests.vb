@@ -17,9 +17,11 @@ Public Class CipherTests
    End Sub
 
    <Fact>
-   Public Sub ATokenThatIsNotOneIsRejected()
-      Assert.Throws(Of NullReferenceException)(Function() UrlSafeCipher.DecryptFromUrlSafe("not a token"))
-      Assert.Throws(Of NullReferenceException)(Function() UrlSafeCipher.DecryptFromUrlSafe("AAAAAAAAAAAAAAAAAAAAAA=="))
+   Public Sub WhatCannotBeCipheredIsRejected()
+      Assert.Throws(Of FormatException)(Function() UrlSafeCipher.DecryptFromUrlSafe("not a token"))
+      Assert.Throws(Of CryptographicException)(Function() UrlSafeCipher.DecryptFromUrlSafe("AAAAAAAAAAAAAAAAAAAAAA=="))
+      ' No text is not handed back as its own token.
+      Assert.Throws(Of ArgumentNullException)(Function() UrlSafeCipher.EncryptToUrlSafe(Nothing))
    End Sub
 
    <Fact>
