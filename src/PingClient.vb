@@ -69,38 +69,44 @@ Public NotInheritable Class PingClient
     Public Function Ping() As Long
         Dim mylargebyobj(255) As Byte
         Dim iEndRead As Integer = 0
-        ' Needs a target set through SetTarget. Only the first resolved address is pinged.
-        Dim icmprequest As New IPEndPoint(_hostent.AddressList(0), 0)
+        ' Needs a target set through SetTarget; without one, or without an IPv4 address for the
+        ' IPv4 socket, Ping returns -1. Only the first IPv4 address is pinged.
+        Dim target As IPAddress = If(_hostent Is Nothing, Nothing, Array.Find(_hostent.AddressList, Function(a As IPAddress) a.AddressFamily = AddressFamily.InterNetwork))
+        If target Is Nothing Then Return -1
+        Dim icmprequest As New IPEndPoint(target, 0)
         Dim icmpback As EndPoint = icmprequest
         Dim myIPEndPoint As EndPoint = New IPEndPoint(defhostent.AddressList(0), 0)
-        ' Adds the 8-byte ICMP header and rounds up to an even size, writing the result back into
-        ' the stored size: 32 becomes 40. A stored size above 247 overflows Byte and throws before
-        ' the Try.
-        SetTtl(CType(GetTtl() + 8, Byte))
-        If GetTtl() Mod 2 = 1 Then SetTtl(CType(GetTtl() + CType(1, Byte), Byte))
-        Dim icmpsendbuff(GetTtl() - 1) As Byte
+        ' Adds the 8-byte ICMP header and rounds up to an even size, leaving the stored size as it
+        ' is: 32 gives 40.
+        Dim packetlen As Integer = GetTtl() + 8
+        If packetlen Mod 2 = 1 Then packetlen += 1
+        Dim icmpsendbuff(packetlen - 1) As Byte
         icmpsendbuff(0) = CType(8, Byte)
         ' Bytes 4 to 7 hold the identifier and sequence fields, both written as zero. Bytes 2 and
         ' 3 stay zero until the checksum fills them.
         BitConverter.GetBytes(CType(GetEchoType(), Int16)).CopyTo(icmpsendbuff, 4)
         BitConverter.GetBytes(CType(GetEchoCode(), Int16)).CopyTo(icmpsendbuff, 6)
-        For ii As Integer = 8 To GetTtl() - 1
+        For ii As Integer = 8 To packetlen - 1
             icmpsendbuff(ii) = CType(ii Mod 8, Byte)
         Next
-        Crc16(icmpsendbuff, GetTtl(), icmpsendbuff(2), icmpsendbuff(3))
+        Crc16(icmpsendbuff, packetlen, icmpsendbuff(2), icmpsendbuff(3))
+        Dim catosock As Socket = Nothing
         Try
-            ' Raw ICMP sockets need administrator rights on Windows. A failure here lands in the
-            ' Catch, and Ping returns 0.
-            Dim catosock As New Socket(AddressFamily.InterNetwork, SocketType.Raw, ProtocolType.Icmp)
+            ' Raw ICMP sockets need administrator rights. A failure here lands in the Catch, which
+            ' reports status 32770 with the error's message, and Ping returns -1.
+            catosock = New Socket(AddressFamily.InterNetwork, SocketType.Raw, ProtocolType.Icmp)
             catosock.Blocking = True
-            catosock.SendTo(icmpsendbuff, 0, GetTtl(), SocketFlags.None, icmprequest)
+            catosock.SendTo(icmpsendbuff, 0, packetlen, SocketFlags.None, icmprequest)
             Dim prestarttime As Integer = Environment.TickCount
             Do
                 System.Windows.Forms.Application.DoEvents()
-                iEndRead = catosock.ReceiveFrom(mylargebyobj, SocketFlags.None, icmpback)
+                ' Waits at most 1 ms for a packet, so the loop keeps to the timeout.
+                If catosock.Poll(1000, SelectMode.SelectRead) Then iEndRead = catosock.ReceiveFrom(mylargebyobj, SocketFlags.None, icmpback)
+                ' An echo request, such as this one seen again on the loopback, is no answer.
+                If iEndRead > 0 AndAlso mylargebyobj(20) = 8 Then iEndRead = 0
             Loop While Not (iEndRead > 0 Or Environment.TickCount - prestarttime > GetTimeoutMs())
-            ' Over 1000 ms reports status 32772 and returns -1.
-            If Environment.TickCount - prestarttime > 1000 Then
+            ' Past the timeout reports status 32772 and returns -1.
+            If Environment.TickCount - prestarttime > GetTimeoutMs() Then
                 myicmpdata.StatusCode = 32772
                 myicmpdata.StatusText = "超时。"
                 Return -1
@@ -108,8 +114,8 @@ Public NotInheritable Class PingClient
             Dim poststarttime As Integer = Environment.TickCount
             If iEndRead > 0 Then
                 ' Raw receives include the IPv4 header. With a 20-byte header, byte 20 is the ICMP
-                ' type of the reply.
-                myicmpdata.StatusCode = mylargebyobj(19) * 256 + mylargebyobj(20)
+                ' type of the reply and byte 21 its code.
+                myicmpdata.StatusCode = mylargebyobj(20) * 256 + mylargebyobj(21)
                 Select Case mylargebyobj(20)
                     Case 0
                         myicmpdata.StatusText = "未收到错误。"
@@ -163,6 +169,11 @@ Public NotInheritable Class PingClient
             End If
             Return CType(poststarttime - prestarttime, Long)
         Catch ex As Exception
+            myicmpdata.StatusCode = 32770
+            myicmpdata.StatusText = ex.Message
+            Return -1
+        Finally
+            If catosock IsNot Nothing Then catosock.Close()
         End Try
     End Function
     ''' <summary>
