@@ -4,9 +4,15 @@ Partial Friend Class HighlightButton
 
    ''' <summary>
    ''' Default icon until SetImage is called. The hover handlers draw onto this Bitmap itself, so
-   ''' their changes stay in it.
+   ''' it shows lit while the mouse is over the button.
    ''' </summary>
    Private ImageEx As Bitmap = ImageResources.Bitmap106()
+
+   ''' <summary>
+   ''' The icon as MouseEnter found it; MouseLeave puts it back, as values clipped at 255 or alpha
+   ''' compounded while lit can't be undone.
+   ''' </summary>
+   Private ImageUnlit As Bitmap = Nothing
 
    Friend BackgroundTint As Color = Color.FromArgb(71, 83, 93)
 
@@ -61,10 +67,11 @@ Partial Friend Class HighlightButton
          Dim gr As Graphics
          Dim bmSource As Bitmap
 
-         ' Source and target are the same Bitmap, so the icon is brightened in place and stays
-         ' that way until MouseLeave darkens it.
+         ' The target is the icon's own Bitmap, so the icon is brightened in place and stays that
+         ' way until MouseLeave puts back the unlit copy kept here.
          gr = Drawing.Graphics.FromImage(GetImage()) 'Create an Graphics object from the source Bitmap object
-         bmSource = GetImage() 'Create a Bitmap image from the source Bitmap object
+         If ImageUnlit Is Nothing Then ImageUnlit = CType(GetImage().Clone(), Bitmap)
+         bmSource = ImageUnlit
          r = Rectangle.Round(bmSource.GetBounds(Drawing.GraphicsUnit.Pixel)) 'Create a Rectangle object equal to the bound of the control
          ' The last matrix row adds 0.1 to red, green and blue. For example, a channel of 100
          ' becomes about 125, and anything past 255 is held at 255.
@@ -90,6 +97,7 @@ Partial Friend Class HighlightButton
          Finally
             ia.Dispose()
             ia = Nothing
+            gr.Dispose()
          End Try
       Catch ex As System.Exception
 
@@ -105,16 +113,16 @@ Partial Friend Class HighlightButton
       Dim cm As System.Drawing.Imaging.ColorMatrix
       Dim cmMatrix()() As Single
 
-      Dim gr As Graphics
+      Dim gr As Graphics = Nothing
       Dim bmSource As Bitmap
 
       Try
          gr = Drawing.Graphics.FromImage(GetImage()) 'Create an Graphics object from the source Bitmap object
-         bmSource = GetImage() 'Create a Bitmap image from the source Bitmap object
+         bmSource = ImageUnlit
          r = New Rectangle(0, 0, bmSource.Width, bmSource.Height) 'Create a Rectangle object equal to the bound of the control
-         ' Subtracts 0.1 per channel: 125 goes back to about 100, and values below 0 are held at
-         ' 0.
-         nValue = -0.1
+         ' Copies the unlit icon back unchanged: the matrix adds nothing, and SourceCopy replaces
+         ' the lit pixels instead of blending over them.
+         nValue = 0
          cmMatrix = New Single()() { _
                                  New Single() {1.0F, 0.0F, 0.0F, 0.0F, 0.0F}, _
                                  New Single() {0.0F, 1.0F, 0.0F, 0.0F, 0.0F}, _
@@ -123,7 +131,10 @@ Partial Friend Class HighlightButton
                                  New Single() {nValue, nValue, nValue, 0, 1}} 'Create the color matrice 
          cm = New System.Drawing.Imaging.ColorMatrix(cmMatrix)
          ia.SetColorMatrix(cm, System.Drawing.Imaging.ColorMatrixFlag.[Default], System.Drawing.Imaging.ColorAdjustType.Bitmap)
+         gr.CompositingMode = Drawing.Drawing2D.CompositingMode.SourceCopy
          gr.DrawImage(bmSource, r, 0, 0, bmSource.Width, bmSource.Height, System.Drawing.GraphicsUnit.Pixel, ia)
+         ImageUnlit.Dispose()
+         ImageUnlit = Nothing
 
          cmd_UserControl.BackColor = Color.Transparent
          cmd_UserControl.Refresh()
@@ -132,6 +143,7 @@ Partial Friend Class HighlightButton
       Finally
          ia.Dispose()
          ia = Nothing
+         If gr IsNot Nothing Then gr.Dispose()
       End Try
    End Sub
 

@@ -11,6 +11,16 @@ Public Class HighlightButtonTests
          Assert.InRange(CInt(lit.R) - before.R, 20, 30)
          Raise(b.cmd_UserControl, "OnMouseLeave", EventArgs.Empty)
          Assert.InRange(CInt(b.GetImage().GetPixel(4, 4).R) - before.R, -2, 2)
+         ' A bright, half-transparent icon comes back as it was: not clipped, not more opaque.
+         Dim icon As New Bitmap(8, 8)
+         Using g As Graphics = Graphics.FromImage(icon)
+            g.Clear(Color.FromArgb(128, 250, 250, 250))
+         End Using
+         before = icon.GetPixel(4, 4)
+         b.SetImage(icon)
+         Raise(b.cmd_UserControl, "OnMouseEnter", EventArgs.Empty)
+         Raise(b.cmd_UserControl, "OnMouseLeave", EventArgs.Empty)
+         Assert.Equal(before, icon.GetPixel(4, 4))
       End Using
    End Sub
 
