@@ -1,51 +1,50 @@
 Public NotInheritable Class UrlSafeCipher
 
-    Friend Shared Function EncryptToUrlSafe(ByVal e As String) As String
-        Dim m As String = String.Empty
+    Friend Shared Function EncryptToUrlSafe(ByVal text As String) As String
         Dim algorithm As SymmetricCipher.CipherAlgorithm = SymmetricCipher.CipherAlgorithm.TripleDES
-        Dim by As New SymmetricCipher(algorithm, True)
+        Dim cipher As New SymmetricCipher(algorithm, True)
 
         Try
-            by.GetKey().SetText(CipherKeys.Key)
+            cipher.GetKey().SetText(CipherKeys.Key)
 
-            Dim f As CipherData = by.Encrypt(New CipherData(e))
+            Dim encrypted As CipherData = cipher.Encrypt(New CipherData(text))
 
-            e = f.ToBase64()
-            e = e.Replace("+"c, "$"c)
-            e = e.Replace("/"c, "_"c)
+            text = encrypted.ToBase64()
+            text = text.Replace("+"c, "$"c)
+            text = text.Replace("/"c, "_"c)
 
         Catch ex As Exception
             Throw
         Finally
             algorithm = Nothing
-            by = Nothing
+            cipher = Nothing
         End Try
 
-        Return e
+        Return text
     End Function
 
-    Friend Shared Function DecryptFromUrlSafe(ByVal e As String) As String
+    Friend Shared Function DecryptFromUrlSafe(ByVal token As String) As String
 
-        Dim by As New SymmetricCipher(SymmetricCipher.CipherAlgorithm.TripleDES, True)
-        Dim u As New CipherData(CipherKeys.Key)
-        Dim m As CipherData = Nothing
+        Dim cipher As New SymmetricCipher(SymmetricCipher.CipherAlgorithm.TripleDES, True)
+        Dim key As New CipherData(CipherKeys.Key)
+        Dim decrypted As CipherData = Nothing
 
         Try
-            Dim t As New CipherData()
+            Dim data As New CipherData()
 
-            e = e.Replace("$"c, "+"c)
-            e = e.Replace("_"c, "/"c)
-            t.SetBase64(e)
-            m = by.Decrypt(t, u)
+            token = token.Replace("$"c, "+"c)
+            token = token.Replace("_"c, "/"c)
+            data.SetBase64(token)
+            decrypted = cipher.Decrypt(data, key)
 
         Catch ex As Exception
             Throw
         Finally
-            u = Nothing
-            by = Nothing
+            key = Nothing
+            cipher = Nothing
         End Try
 
-        Return m.ToText()
+        Return decrypted.ToText()
     End Function
 
 End Class
