@@ -56,7 +56,7 @@ Partial Friend Class HighlightButton
    End Sub
 
 
-   Private Sub UserControlButton_MouseHover(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_UserControl.MouseEnter
+   Private Sub cmd_UserControl_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_UserControl.MouseEnter
       Try
          Dim nValue As Single
          Dim r As Rectangle
@@ -106,7 +106,7 @@ Partial Friend Class HighlightButton
       End Try
    End Sub
 
-   Private Sub UserControlButton_MouseOut(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_UserControl.MouseLeave
+   Private Sub cmd_UserControl_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmd_UserControl.MouseLeave
       Dim nValue As Single
       Dim r As Rectangle
       Dim ia As New System.Drawing.Imaging.ImageAttributes()
