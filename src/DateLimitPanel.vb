@@ -1,6 +1,6 @@
 Friend NotInheritable Class DateLimitPanel
 
-    Private s As String = "Set Link Filter"
+    Private caption As String = "Set Link Filter"
 
     Public Sub New()
         MyBase.New()
@@ -20,13 +20,12 @@ Friend NotInheritable Class DateLimitPanel
 
     Private Sub ctl__DropShadow1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles ctl__DropShadow1.Paint
         Try
-            Dim sz As Integer = Me.Width
-            DropShadow.Draw_Crop(e, s, sz, 12)
+            DropShadow.Draw_Crop(e, caption, Me.Width, 12)
         Catch ex As Exception
         End Try
     End Sub
 
-    Private Sub all_Control_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles chk_MaxDate.CheckedChanged
+    Private Sub chk_MaxDate_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles chk_MaxDate.CheckedChanged
         Try
 
             If fm Is Nothing Then Exit Sub
@@ -66,14 +65,14 @@ Friend NotInheritable Class DateLimitPanel
 
             ' A SavedSize outside 0 to 99, the control's range, throws here and the error is
             ' swallowed.
-            Me.num_size.Value = CDec(SavedSize)
+            Me.num_size.Value = SavedSize
 
 
         Catch
         End Try
     End Sub
 
-    Private Sub num_size__ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles num_size.ValueChanged
+    Private Sub num_size_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles num_size.ValueChanged
         Try
             If fm Is Nothing Then Exit Sub
             If System.Threading.Thread.VolatileRead(fm.InfoBox_is_updating) = 1 Then Update_GUI() : Exit Sub
@@ -85,7 +84,7 @@ Friend NotInheritable Class DateLimitPanel
         End Try
     End Sub
 
-    Private Sub Numer_of_workers_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dt_From.ValueChanged
+    Private Sub dt_From_ValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles dt_From.ValueChanged
         Try
             If fm Is Nothing Then Exit Sub
             If System.Threading.Thread.VolatileRead(fm.InfoBox_is_updating) = 1 Then Update_GUI() : Exit Sub
