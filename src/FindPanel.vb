@@ -7,7 +7,7 @@ Partial Friend Class FindPanel
    ''' </summary>
    Private m_frmMain As ScoopTheWeb.frmMain
 
-   Private cLoc As String = "Find For* WorkSearch – Program Files (x86) – Windows Live – Family Safety"
+   Private caption As String = "Find For* WorkSearch – Program Files (x86) – Windows Live – Family Safety"
 
    Public Sub New()
       ' This call is required by the Windows Form Designer.
@@ -17,7 +17,7 @@ Partial Friend Class FindPanel
    Private Sub ctl__DropShadow1_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles ctl__DropShadow1.Paint
       Try
          ' The caption is laid out against the panel's own width.
-         DropShadow.DrawLabel(e, cLoc, MyBase.Width, 10)
+         DropShadow.DrawLabel(e, caption, MyBase.Width, 10)
       Catch ex As Exception
 
       Finally
